@@ -242,8 +242,8 @@ Public Class Form1
 
     Private Sub NCheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkSpdEn.CheckedChanged
         If ChkSpdEn.Checked Then ' set the update of the speed to timer1 so they can update hopefully independently of everything
-            Timer1.Enabled = True
             ChkAutoEn.Checked = False
+            Timer1.Enabled = True
         Else 'if ther speed control is unchecked then set the speed to 1 and stop updating it
             Timer1.Enabled = False
             MP.settings.rate = 1
