@@ -6,13 +6,13 @@
 Namespace Global.Nevron.UI
 
     Public Class NTickInfo
-        Public ReadOnly SmallFrequency As Integer
-        Public ReadOnly LargeFrequency As Integer
+        Public ReadOnly SmallChange As Integer
+        Public ReadOnly Frequency As Integer
         Public ReadOnly Style As TickStyle
 
-        Public Sub New(ByVal smallFrequency As Integer, ByVal largeFrequency As Integer, ByVal style As TickStyle)
-            Me.SmallFrequency = smallFrequency
-            Me.LargeFrequency = largeFrequency
+        Public Sub New(ByVal smallChange As Integer, ByVal frequency As Integer, ByVal style As TickStyle)
+            Me.SmallChange = smallChange
+            Me.Frequency = frequency
             Me.Style = style
         End Sub
     End Class
@@ -160,8 +160,8 @@ Namespace Global.Nevron.UI.WinForm.Controls
                 Return New Nevron.UI.NTickInfo(SmallChange, TickFrequency, TickStyle)
             End Get
             Set(ByVal value As Nevron.UI.NTickInfo)
-                SmallChange = value.SmallFrequency
-                TickFrequency = value.LargeFrequency
+                SmallChange = value.SmallChange
+                TickFrequency = value.Frequency
                 TickStyle = value.Style
             End Set
         End Property
