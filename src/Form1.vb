@@ -82,8 +82,9 @@ Public Class Form1
         Dim tempcount As Double
         If ChkLoop.Checked = True Then 'Check if loop is enabled
             ' Positions are in seconds. The text in TxtTo and txtFrom is converted to Double
-            ' implicitly, so empty or non-numeric text throws here.
-            If MP.Ctlcontrols.currentPosition >= TxtTo.Text Then 'If the marker is after the end of the loop then go back to the start
+            ' implicitly, so non-numeric text throws here. While either is empty, as when the
+            ' user is typing a new value, playback does not jump back.
+            If TxtTo.Text <> "" AndAlso txtFrom.Text <> "" AndAlso MP.Ctlcontrols.currentPosition >= TxtTo.Text Then 'If the marker is after the end of the loop then go back to the start
                 MP.Ctlcontrols.currentPosition = txtFrom.Text
                 If ChkAutoEn.Checked Then
 
@@ -97,11 +98,11 @@ Public Class Form1
                         ' The count restarts at 1, not 0.
                         lbltempcount2 = 1 'reset the loop count
                         lbltempcount.Text = 1
-                        If tempcount < TxtSpSpeed.Text Then 'if the current temp speed is less than the final speed then increase the temp speed by the increment
+                        If tempcount < Val(TxtSpSpeed.Text) Then 'if the current temp speed is less than the final speed then increase the temp speed by the increment
                             ' The increment is applied only while the speed is below the final
-                            ' speed.
-                            tempcount = tempcount + TxtPctInc.Text
-                            lbltempspeed.Text = tempcount
+                            ' speed, and the step stops at the final speed. tempcount keeps the speed
+                            ' of the pass just played.
+                            lbltempspeed.Text = Math.Min(tempcount + TxtPctInc.Text, Val(TxtSpSpeed.Text))
                         End If
                     Else
                         lbltempcount.Text = lbltempcount.Text + 1
@@ -112,10 +113,11 @@ Public Class Form1
 
             End If
             ' tempcount only gets a value when playback has just jumped back to the loop start. On
-            ' other ticks it stays 0, so no reset happens.
-            If tempcount >= TxtSpSpeed.Text Then 'If the tempspeed has reached the final speed then go back to the start speed
+            ' other ticks it stays 0, so no reset happens. The reset comes after a pass at the final
+            ' speed. An empty final speed field reads as 0.
+            If tempcount >= Val(TxtSpSpeed.Text) Then 'If the tempspeed has reached the final speed then go back to the start speed
                 ' A final speed under 40 also leaves the trainer speed where it is.
-                If TxtSpSpeed.Text >= 40 Then
+                If Val(TxtSpSpeed.Text) >= 40 Then
 
                     lbltempspeed.Text = txtStSpeed.Text
 
@@ -188,9 +190,10 @@ Public Class Form1
             ' lbltempspeed is a hidden label that holds the trainer's current speed in percent.
             ' Timer1 reads it on each tick.
             Timer1.Enabled = True
-        Else
+        Else 'turning the trainer off returns to normal speed, as turning off manual speed does
 
             Timer1.Enabled = False
+            MP.settings.rate = 1
         End If
     End Sub
 
@@ -202,8 +205,8 @@ Public Class Form1
             MP.settings.rate = CType(lblPercentmanual.Text, Double) / 100
 
         ElseIf ChkAutoEn.Checked = True Then
-            ' A final speed under 40 leaves the rate unchanged while the trainer is on.
-            If TxtSpSpeed.Text < 40 Then
+            ' A final speed under 40, or an empty one, leaves the rate unchanged while the trainer is on.
+            If Val(TxtSpSpeed.Text) < 40 Then
             Else
                 ' The percent becomes a rate, so a speed of 75 plays at 0.75.
                 MP.settings.rate = CType(lbltempspeed.Text, Double) / 100 'If the Auto speed is checked then take the temp speed as the used value

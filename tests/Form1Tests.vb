@@ -129,6 +129,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub LoopJumpsBackToFromOncePastTo()
         Open()
+        form.TxtSpSpeed.Text = "" ' the trainer's final speed, which manual practice leaves empty
         Raise(form.FiveSecondTmr, "OnTick")
         form.TrkFrom.TrackBarElement.Value = 2
         Raise(form.TrkFrom, "OnClick")
@@ -144,10 +145,17 @@ Public Class Form1Tests
         Assert.InRange(form.MP.Ctlcontrols.currentPosition, 3, 3.5)
         PassLoopEnd()
         Assert.InRange(form.MP.Ctlcontrols.currentPosition, 2, 2.5)
+        ' While the user retypes From or To, playback goes on.
+        form.txtFrom.Text = ""
+        PassLoopEnd()
+        Assert.InRange(form.MP.Ctlcontrols.currentPosition, 5.5, 6)
+        form.TxtTo.Text = ""
+        Raise(form.HalfSecondTmr, "OnTick")
+        Assert.InRange(form.MP.Ctlcontrols.currentPosition, 5.5, 6)
     End Sub
 
     <Fact>
-    Public Sub TrainerRaisesTheSpeedEveryLoopsAndStartsOverAtTheFinalSpeed()
+    Public Sub TrainerRaisesTheSpeedEveryLoopsUpToTheFinalSpeedThenStartsOver()
         Open()
         form.TxtSpSpeed.Text = "90"
         form.TxtPctInc.Text = "10"
@@ -166,7 +174,13 @@ Public Class Form1Tests
         Raise(form.Timer1, "OnTick")
         Assert.Equal(0.85, form.MP.settings.rate)
         PassLoopEnd()
+        Assert.Equal("90", form.lbltempspeed.Text)
+        Raise(form.Timer1, "OnTick")
+        Assert.Equal(0.9, form.MP.settings.rate)
+        PassLoopEnd()
         Assert.Equal("75", form.lbltempspeed.Text)
+        form.ChkAutoEn.Checked = False
+        Assert.Equal(1, form.MP.settings.rate)
     End Sub
 
     <Fact>
