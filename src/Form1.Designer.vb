@@ -65,8 +65,8 @@ Partial Class Form1
         Me.Label7 = New System.Windows.Forms.Label()
         Me.LblX = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.FiveSecondTmr = New System.Windows.Forms.Timer(Me.components)
-        Me.HalfSecondTmr = New System.Windows.Forms.Timer(Me.components)
+        Me.PositionTmr = New System.Windows.Forms.Timer(Me.components)
+        Me.LoopTmr = New System.Windows.Forms.Timer(Me.components)
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
@@ -549,13 +549,13 @@ Partial Class Form1
         Me.Label6.Text = "0"
         Me.Label6.Visible = False
         '
-        'FiveSecondTmr
+        'PositionTmr
         '
-        Me.FiveSecondTmr.Interval = 1000
+        Me.PositionTmr.Interval = 1000
         '
-        'HalfSecondTmr
+        'LoopTmr
         '
-        Me.HalfSecondTmr.Interval = 200
+        Me.LoopTmr.Interval = 200
         '
         'OpenFileDialog1
         '
@@ -654,8 +654,8 @@ Partial Class Form1
     Friend WithEvents BtnLoopStartSet As Nevron.UI.WinForm.Controls.NButton
     Friend WithEvents MP As AxWMPLib.AxWindowsMediaPlayer
     Friend WithEvents MPPositionTrack As Nevron.UI.WinForm.Controls.NTrackBar
-    Friend WithEvents FiveSecondTmr As System.Windows.Forms.Timer
-    Friend WithEvents HalfSecondTmr As System.Windows.Forms.Timer
+    Friend WithEvents PositionTmr As System.Windows.Forms.Timer
+    Friend WithEvents LoopTmr As System.Windows.Forms.Timer
     Friend WithEvents TrkSpeed As Nevron.UI.WinForm.Controls.NTrackBar
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents lbltempspeed As System.Windows.Forms.Label

@@ -18,8 +18,8 @@ Public Class Form1
         MP.Ctlcontrols.currentPosition = MPPositionTrack.TrackBarElement.Value 'makes the media position change with this
 
     End Sub
-    Private Sub FiveSecondTmr_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FiveSecondTmr.Tick
-        ' FiveSecondTmr ticks every 1000 ms. It starts only once a file is opened, so currentMedia
+    Private Sub PositionTmr_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PositionTmr.Tick
+        ' PositionTmr ticks every 1000 ms. It starts only once a file is opened, so currentMedia
         ' is set by then.
         MPPositionTrack.TrackBarElement.Maximum = MP.currentMedia.duration.ToString 'Set the maximum and value to the length of the track and the current position
         MPPositionTrack.TrackBarElement.Value = MP.Ctlcontrols.currentPosition
@@ -76,8 +76,8 @@ Public Class Form1
     End Sub
 
     'Auto Speed Control
-    Private Sub HalfSecondTmr_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HalfSecondTmr.Tick
-        ' HalfSecondTmr ticks every 200 ms and runs only while looping is enabled, so the jump
+    Private Sub LoopTmr_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoopTmr.Tick
+        ' LoopTmr ticks every 200 ms and runs only while looping is enabled, so the jump
         ' back happens up to 200 ms after the loop end.
         Dim tempcount As Double
         If ChkLoop.Checked = True Then 'Check if loop is enabled
@@ -130,7 +130,7 @@ Public Class Form1
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         MP.URL = OpenFileDialog1.FileName 'Sets the URL of the media player object to the selected file from the open dialog box
         ' The volume slider only applies on click, so its value is pushed when a file is opened.
-        FiveSecondTmr.Enabled = True 'Starts the position update timer
+        PositionTmr.Enabled = True 'Starts the position update timer
         MP.settings.volume = NTrackBar1.TrackBarElement.Value
     End Sub
 
@@ -173,9 +173,9 @@ Public Class Form1
     Private Sub ChkLoop_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkLoop.CheckedChanged
 
         If ChkLoop.Checked Then
-            HalfSecondTmr.Enabled = True
+            LoopTmr.Enabled = True
         Else
-            HalfSecondTmr.Enabled = False
+            LoopTmr.Enabled = False
         End If
 
     End Sub

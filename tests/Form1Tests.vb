@@ -34,7 +34,7 @@ Public Class Form1Tests
     ' Plays past the loop end and lets the loop timer tick.
     Private Sub PassLoopEnd()
         form.MP.Ctlcontrols.currentPosition = CDbl(form.TxtTo.Text) + 0.5
-        Raise(form.HalfSecondTmr, "OnTick")
+        Raise(form.LoopTmr, "OnTick")
     End Sub
 
     <Fact>
@@ -56,9 +56,9 @@ Public Class Form1Tests
         Open()
         Assert.Equal(3, form.MP.playState)
         Assert.Equal(40, form.MP.settings.volume)
-        Assert.True(form.FiveSecondTmr.Enabled)
+        Assert.True(form.PositionTmr.Enabled)
         form.MP.Ctlcontrols.currentPosition = 4
-        Raise(form.FiveSecondTmr, "OnTick")
+        Raise(form.PositionTmr, "OnTick")
         Assert.Equal(10, form.MPPositionTrack.TrackBarElement.Maximum)
         Assert.Equal(4, form.MPPositionTrack.TrackBarElement.Value)
         Assert.Equal(10, form.TrkFrom.TrackBarElement.Maximum)
@@ -76,7 +76,7 @@ Public Class Form1Tests
         Assert.Equal(3, form.MP.playState)
         Assert.True(form.PictureBox2.Visible)
         form.MP.Ctlcontrols.pause()
-        Raise(form.FiveSecondTmr, "OnTick")
+        Raise(form.PositionTmr, "OnTick")
         Assert.True(form.PictureBox1.Visible)
         Assert.False(form.PictureBox2.Visible)
     End Sub
@@ -84,7 +84,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub PositionBarSeeks()
         Open()
-        Raise(form.FiveSecondTmr, "OnTick")
+        Raise(form.PositionTmr, "OnTick")
         form.MPPositionTrack.TrackBarElement.Value = 6
         Raise(form.MPPositionTrack, "OnClick")
         Assert.InRange(form.MP.Ctlcontrols.currentPosition, 6, 6.5)
@@ -130,7 +130,7 @@ Public Class Form1Tests
     Public Sub LoopJumpsBackToFromOncePastTo()
         Open()
         form.TxtSpSpeed.Text = "" ' the trainer's final speed, which manual practice leaves empty
-        Raise(form.FiveSecondTmr, "OnTick")
+        Raise(form.PositionTmr, "OnTick")
         form.TrkFrom.TrackBarElement.Value = 2
         Raise(form.TrkFrom, "OnClick")
         Assert.Equal("2", form.txtFrom.Text)
@@ -139,9 +139,9 @@ Public Class Form1Tests
         Assert.Equal(5, form.TrkTo.TrackBarElement.Value)
         Assert.InRange(CDbl(form.TxtTo.Text), 5, 5.5)
         form.ChkLoop.Checked = True
-        Assert.True(form.HalfSecondTmr.Enabled)
+        Assert.True(form.LoopTmr.Enabled)
         form.MP.Ctlcontrols.currentPosition = 3
-        Raise(form.HalfSecondTmr, "OnTick")
+        Raise(form.LoopTmr, "OnTick")
         Assert.InRange(form.MP.Ctlcontrols.currentPosition, 3, 3.5)
         PassLoopEnd()
         Assert.InRange(form.MP.Ctlcontrols.currentPosition, 2, 2.5)
@@ -150,7 +150,7 @@ Public Class Form1Tests
         PassLoopEnd()
         Assert.InRange(form.MP.Ctlcontrols.currentPosition, 5.5, 6)
         form.TxtTo.Text = ""
-        Raise(form.HalfSecondTmr, "OnTick")
+        Raise(form.LoopTmr, "OnTick")
         Assert.InRange(form.MP.Ctlcontrols.currentPosition, 5.5, 6)
     End Sub
 
