@@ -26,7 +26,7 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.NGroupBoxEx1 = New Nevron.UI.WinForm.Controls.NGroupBoxEx()
         Me.Label9 = New System.Windows.Forms.Label()
-        Me.NTrackBar1 = New Nevron.UI.WinForm.Controls.NTrackBar()
+        Me.TrkVolume = New Nevron.UI.WinForm.Controls.NTrackBar()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.MPPositionTrack = New Nevron.UI.WinForm.Controls.NTrackBar()
@@ -74,7 +74,7 @@ Partial Class Form1
         Me.OpenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         CType(Me.NGroupBoxEx1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.NGroupBoxEx1.SuspendLayout()
-        CType(Me.NTrackBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TrkVolume, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MPPositionTrack, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -96,7 +96,7 @@ Partial Class Form1
         'NGroupBoxEx1
         '
         Me.NGroupBoxEx1.Controls.Add(Me.Label9)
-        Me.NGroupBoxEx1.Controls.Add(Me.NTrackBar1)
+        Me.NGroupBoxEx1.Controls.Add(Me.TrkVolume)
         Me.NGroupBoxEx1.Controls.Add(Me.PictureBox2)
         Me.NGroupBoxEx1.Controls.Add(Me.PictureBox1)
         Me.NGroupBoxEx1.Controls.Add(Me.MPPositionTrack)
@@ -117,16 +117,16 @@ Partial Class Form1
         Me.Label9.TabIndex = 57
         Me.Label9.Text = "Volume"
         '
-        'NTrackBar1
+        'TrkVolume
         '
-        Me.NTrackBar1.Location = New System.Drawing.Point(486, 38)
-        Me.NTrackBar1.Name = "NTrackBar1"
-        Me.NTrackBar1.Size = New System.Drawing.Size(34, 362)
-        Me.NTrackBar1.TabIndex = 56
-        Me.NTrackBar1.Text = "NTrackBar4"
-        Me.NTrackBar1.TrackBarElement.Maximum = 100
-        Me.NTrackBar1.TrackBarElement.Orientation = System.Windows.Forms.Orientation.Vertical
-        Me.NTrackBar1.TrackBarElement.TickInfo = New Nevron.UI.NTickInfo(1, 12, System.Windows.Forms.TickStyle.None)
+        Me.TrkVolume.Location = New System.Drawing.Point(486, 38)
+        Me.TrkVolume.Name = "TrkVolume"
+        Me.TrkVolume.Size = New System.Drawing.Size(34, 362)
+        Me.TrkVolume.TabIndex = 56
+        Me.TrkVolume.Text = "NTrackBar4"
+        Me.TrkVolume.TrackBarElement.Maximum = 100
+        Me.TrkVolume.TrackBarElement.Orientation = System.Windows.Forms.Orientation.Vertical
+        Me.TrkVolume.TrackBarElement.TickInfo = New Nevron.UI.NTickInfo(1, 12, System.Windows.Forms.TickStyle.None)
         '
         'PictureBox2
         '
@@ -600,7 +600,7 @@ Partial Class Form1
         CType(Me.NGroupBoxEx1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.NGroupBoxEx1.ResumeLayout(False)
         Me.NGroupBoxEx1.PerformLayout()
-        CType(Me.NTrackBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TrkVolume, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MPPositionTrack, System.ComponentModel.ISupportInitialize).EndInit()
@@ -666,7 +666,7 @@ Partial Class Form1
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChkSpdEn As Nevron.UI.WinForm.Controls.NCheckBox
-    Friend WithEvents NTrackBar1 As Nevron.UI.WinForm.Controls.NTrackBar
+    Friend WithEvents TrkVolume As Nevron.UI.WinForm.Controls.NTrackBar
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents btnReset As Nevron.UI.WinForm.Controls.NButton
     Friend WithEvents Label10 As System.Windows.Forms.Label

@@ -12,7 +12,7 @@ Public Class Form1
     Private Sub NGroupBoxEx1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NGroupBoxEx1.Click
 
     End Sub
-    Private Sub NTrackBar4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MPPositionTrack.Click
+    Private Sub MPPositionTrack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MPPositionTrack.Click
 
 
         MP.Ctlcontrols.currentPosition = MPPositionTrack.TrackBarElement.Value 'makes the media position change with this
@@ -58,7 +58,7 @@ Public Class Form1
         ' The manual speed, volume and trainer speed all start at 100.
         lblPercentmanual.Text = 100 'reset the manual speed to 100 percent
         TrkSpeed.TrackBarElement.Value = 100
-        NTrackBar1.TrackBarElement.Value = 100
+        TrkVolume.TrackBarElement.Value = 100
         lbltempspeed.Text = TrkSpeed.TrackBarElement.Value
     End Sub
 
@@ -69,7 +69,7 @@ Public Class Form1
     'Manual Speed Settings
 
     'Set the percent of speed for manual control
-    Private Sub NTrackBar1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrkSpeed.Click
+    Private Sub TrkSpeed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrkSpeed.Click
         lblPercentmanual.Text = TrkSpeed.TrackBarElement.Value 'change the displayed %
         lbltempspeed.Text = TrkSpeed.TrackBarElement.Value 'Used to play the speed
 
@@ -131,7 +131,7 @@ Public Class Form1
         MP.URL = OpenFileDialog1.FileName 'Sets the URL of the media player object to the selected file from the open dialog box
         ' The volume slider only applies on click, so its value is pushed when a file is opened.
         PositionTmr.Enabled = True 'Starts the position update timer
-        MP.settings.volume = NTrackBar1.TrackBarElement.Value
+        MP.settings.volume = TrkVolume.TrackBarElement.Value
     End Sub
 
     Private Sub ChkSpdEn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -148,7 +148,7 @@ Public Class Form1
         txtFrom.Text = TrkFrom.TrackBarElement.Value 'Loop from position
     End Sub
 
-    Private Sub NTrackBar3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrkTo.Click
+    Private Sub TrkTo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrkTo.Click
         TxtTo.Text = TrkTo.TrackBarElement.Value 'loop to position
     End Sub
 
@@ -293,8 +293,8 @@ Public Class Form1
 
     End Sub
 
-    Private Sub NTrackBar1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NTrackBar1.Click
-        MP.settings.volume = NTrackBar1.TrackBarElement.Value
+    Private Sub TrkVolume_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrkVolume.Click
+        MP.settings.volume = TrkVolume.TrackBarElement.Value
     End Sub
 
    

@@ -46,13 +46,13 @@ Public Class Form1Tests
         Assert.Equal("RewindRewind", main.Text)
         Assert.Equal("100", main.lblPercentmanual.Text)
         Assert.Equal(100, main.TrkSpeed.TrackBarElement.Value)
-        Assert.Equal(100, main.NTrackBar1.TrackBarElement.Value)
+        Assert.Equal(100, main.TrkVolume.TrackBarElement.Value)
         main.Dispose()
     End Sub
 
     <Fact>
     Public Sub OpenPlaysTheFileAtTheSliderVolumeAndTheTimerFollowsIt()
-        form.NTrackBar1.TrackBarElement.Value = 40
+        form.TrkVolume.TrackBarElement.Value = 40
         Open()
         Assert.Equal(3, form.MP.playState)
         Assert.Equal(40, form.MP.settings.volume)
@@ -93,8 +93,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub VolumeBarSetsTheVolume()
         Open()
-        form.NTrackBar1.TrackBarElement.Value = 30
-        Raise(form.NTrackBar1, "OnClick")
+        form.TrkVolume.TrackBarElement.Value = 30
+        Raise(form.TrkVolume, "OnClick")
         Assert.Equal(30, form.MP.settings.volume)
     End Sub
 
