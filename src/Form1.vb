@@ -1,4 +1,3 @@
-Imports System.CodeDom
 Imports Nevron.UI.WinForm.Controls
 
 Public Class Form1
@@ -21,17 +20,13 @@ Public Class Form1
     Private Sub PositionTmr_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PositionTmr.Tick
         ' PositionTmr ticks every 1000 ms. It starts only once a file is opened, so currentMedia
         ' is set by then.
-        MPPositionTrack.TrackBarElement.Maximum = MP.currentMedia.duration.ToString 'Set the maximum and value to the length of the track and the current position
+        MPPositionTrack.TrackBarElement.Maximum = MP.currentMedia.duration 'Set the maximum and value to the length of the track and the current position
         MPPositionTrack.TrackBarElement.Value = MP.Ctlcontrols.currentPosition
-        Dim frommax As Double
-        Dim tomax As Double
         ' playState 3 is playing, 1 is stopped and 2 is paused in the Windows Media Player
         ' control.
         If MP.playState = 3 Then 'Checks if media is playing to set the values of the loop to 1-length of track
-            frommax = MP.currentMedia.duration.ToString
-            tomax = MP.currentMedia.duration
-            TrkFrom.TrackBarElement.Maximum = frommax
-            TrkTo.TrackBarElement.Maximum = tomax
+            TrkFrom.TrackBarElement.Maximum = MP.currentMedia.duration
+            TrkTo.TrackBarElement.Maximum = MP.currentMedia.duration
         End If
        
 
@@ -53,8 +48,6 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        Dim argv As String
-        argv = System.Environment.CommandLine
         ' The manual speed, volume and trainer speed all start at 100.
         lblPercentmanual.Text = 100 'reset the manual speed to 100 percent
         TrkSpeed.TrackBarElement.Value = 100
